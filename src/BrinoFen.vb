@@ -75,10 +75,6 @@ Public Class BrinoFen
             ht.Add("BNumber", Print_TransactionNumber)
             ht.Add("SCode", Print_StoreCode)
             BillInfo = Web.Util4ISPrint.ISBillHelper.GetInternalSalesHeader4Print(Con, ht)
-            ht.Add("BDate", Print_TransactionDate)
-            ht.Add("BSeries", Print_TransactionSeries)
-            ht.Add("BNumber", Print_TransactionNumber)
-            ht.Add("SCode", Print_StoreCode)
             strDetail = Web.Util4ISPrint.ISBillHelper.GetInternalSalesDetail4Print(Con, ht)
 
             sw = New IO.StringReader(strDetail)

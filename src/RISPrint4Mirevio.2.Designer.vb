@@ -1,7 +1,0 @@
-Imports DevExpress.XtraReports.UI
-
-Partial Class RISPrint4Mirevio
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-
-End Class
