@@ -9,21 +9,20 @@ Namespace DevExpress.XtraPrinting
 End Namespace
 
 Namespace DevExpress.XtraReports.UI
+    ' A binding reads its column from the row of the report's DataSource being printed.
     Public Class XRBinding
-        Public Sub New(ByVal propertyName As String, ByVal dataSource As Object, ByVal dataMember As String)
+        Public Sub New(ByVal propertyName As String, ByVal dataMember As String)
             Me.PropertyName = propertyName
-            Me.DataSource = dataSource
             Me.DataMember = dataMember
         End Sub
         Public ReadOnly Property PropertyName As String
-        Public ReadOnly Property DataSource As Object
         Public ReadOnly Property DataMember As String
     End Class
 
     Public Class XRBindingCollection
         Inherits List(Of XRBinding)
         Public Overloads Sub Add(ByVal propertyName As String, ByVal dataSource As Object, ByVal dataMember As String)
-            Add(New XRBinding(propertyName, dataSource, dataMember))
+            Add(New XRBinding(propertyName, dataMember))
         End Sub
     End Class
 
