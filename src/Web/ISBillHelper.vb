@@ -18,9 +18,8 @@ Namespace Global.Fennoren.Web.Util4ISPrint
                 If Not reader.Read() Then Return ""
                 Dim header As Xml.XmlElement = Document.CreateElement("BillHeader")
                 For i As Integer = 0 To reader.FieldCount - 1
-                    If Not reader.IsDBNull(i) AndAlso CStr(reader(i)) <> "" Then
-                        header.SetAttribute(reader.GetName(i), Convert.ToString(reader(i), Globalization.CultureInfo.InvariantCulture))
-                    End If
+                    Dim value As String = Convert.ToString(reader(i), Globalization.CultureInfo.InvariantCulture)
+                    If value <> "" Then header.SetAttribute(reader.GetName(i), value)
                 Next
                 Document.AppendChild(Document.CreateElement("BillInfo")).AppendChild(header)
             End Using

@@ -42,7 +42,8 @@ Namespace DevExpress.XtraReports.UI
         End Function
 
         Friend Overridable Sub Export(ByVal writer As IO.TextWriter, ByVal row As DataRow)
-            If PrintedText(row) <> "" Then writer.WriteLine(PrintedText(row))
+            Dim printed As String = PrintedText(row)
+            If printed <> "" Then writer.WriteLine(printed)
             For Each child As XRControl In Controls
                 child.Export(writer, row)
             Next
