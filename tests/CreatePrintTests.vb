@@ -8,8 +8,12 @@ Imports Fennoren.Web.Help
 Public Class CreatePrintTests
     Implements IDisposable
 
+    Private Const Tables As String = "Setup, Store, OptionParameter, Option4Store, InternalSalesHeader, InternalSalesDetail"
+
     Public Sub New()
-        Execute("INSERT INTO Setup VALUES ('Mirevio Retail');
+        ' Rows that a stopped run or a hand-made bill left behind would clash with these.
+        Execute("TRUNCATE " & Tables & ";
+            INSERT INTO Setup VALUES ('Mirevio Retail');
             INSERT INTO Store VALUES (12, 'Anna Nagar', 'Mirevio', '12 Main Road', 'Anna Nagar', 'Chennai', '600040', '044-2345678', 'TIN12', 'CST12'),
                 (14, 'T Nagar', NULL, '5 Usman Road', 'T Nagar', 'Chennai', '600017', '044-9876543', 'TIN14', 'CST14');
             INSERT INTO OptionParameter VALUES (1, 'BillHeaderMessage1', 'Subject to Chennai jurisdiction', true);
@@ -24,7 +28,7 @@ Public Class CreatePrintTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Execute("TRUNCATE Setup, Store, OptionParameter, Option4Store, InternalSalesHeader, InternalSalesDetail")
+        Execute("TRUNCATE " & Tables)
     End Sub
 
     Private Shared Sub Execute(ByVal sql As String)
