@@ -86,6 +86,8 @@ Public Class BrinoFen
             If BillInfo.Contains("<BillInfo>") Then
                 Document = New Xml.XmlDocument
                 Document.LoadXml(BillInfo)
+            Else
+                Throw New InvalidOperationException("No header for bill " & Print_TransactionSeries & "/" & Print_TransactionNumber & " of store " & Print_StoreCode)
             End If
 
             BillHeader = Document.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
@@ -122,7 +124,7 @@ Public Class BrinoFen
                 If objStore.Address3 <> "" Then
                     str.Append(objStore.Address3)
                 End If
-                If objStore.Pincode <> "" Or objStore.Pincode <> 0 Then
+                If objStore.Pincode <> "" AndAlso objStore.Pincode <> 0 Then
                     str.Append(" - " & objStore.Pincode & ",")
                     str.Append(vbCrLf)
                 End If
@@ -146,7 +148,7 @@ Public Class BrinoFen
                     strSman.Append(SMan.Address2 & "," & vbCrLf)
                 End If
                 If SMan.Address3 <> "" Then
-                    If Not IsDBNull(SMan.Pincode) And SMan.Pincode <> 0 Then
+                    If Not IsDBNull(SMan.Pincode) And Val(SMan.Pincode) <> 0 Then
                         strSman.Append(SMan.Address3 & " - " & SMan.Pincode & "," & vbCrLf)
                     Else
                         strSman.Append(SMan.Address3 & "," & vbCrLf)
@@ -161,10 +163,10 @@ Public Class BrinoFen
                 If SMan.LandLine <> "" Then
                     strSman.Append("Phone : " & SMan.LandLine & vbCrLf)
                 End If
-                If objStore.TINNumber <> "" Then
+                If SMan.TINNumber <> "" Then
                     strSman.Append("TIN No : " & SMan.TINNumber & vbCrLf)
                 End If
-                If objStore.CSTNumber <> "" Then
+                If SMan.CSTNumber <> "" Then
                     strSman.Append("CST :" & SMan.CSTNumber)
                 End If
                 BillPrint.lblSManCity.Text = strSman.ToString
@@ -188,7 +190,7 @@ Public Class BrinoFen
                 If objStore.Address3 <> "" Then
                     str.Append(objStore.Address3)
                 End If
-                If objStore.Pincode <> "" Or objStore.Pincode <> 0 Then
+                If objStore.Pincode <> "" AndAlso objStore.Pincode <> 0 Then
                     str.Append(" - " & objStore.Pincode & "," & vbCrLf)
                     str.Append(vbCrLf)
                 End If
@@ -209,7 +211,7 @@ Public Class BrinoFen
                     strSman.Append(SMan.Address2 & ",")
                 End If
                 If SMan.Address3 <> "" Then
-                    If Not IsDBNull(SMan.Pincode) And SMan.Pincode <> 0 Then
+                    If Not IsDBNull(SMan.Pincode) And Val(SMan.Pincode) <> 0 Then
                         strSman.Append(SMan.Address3 & " - " & SMan.Pincode & "," & vbCrLf)
                     Else
                         strSman.Append(SMan.Address3 & "," & vbCrLf)
@@ -223,10 +225,10 @@ Public Class BrinoFen
                 If SMan.LandLine <> "" Then
                     strSman.Append("Phone : " & SMan.LandLine & vbCrLf)
                 End If
-                If objStore.TINNumber <> "" Then
+                If SMan.TINNumber <> "" Then
                     strSman.Append("TIN No : " & SMan.TINNumber & vbCrLf)
                 End If
-                If objStore.CSTNumber <> "" Then
+                If SMan.CSTNumber <> "" Then
                     strSman.Append("CST :" & SMan.CSTNumber)
                 End If
                 BillPrint.lblSalesmanAdd.Text = StoreBrandName
@@ -280,7 +282,7 @@ Public Class BrinoFen
                 ' amount row under it never gets ProductCode or Style. The amount row is
                 ' reached as Row + 1, so rows must stay in pairs, in insertion order, with
                 ' nothing inserted, sorted or deleted between them.
-                rows = PrintTable.Select("ProductCode='" & obj("ProductCode") & "' AND Style='" & obj("Attribute1") & "'")
+                rows = PrintTable.Select("ProductCode='" & obj("ProductCode") & "' AND Style='" & Replace(obj("Attribute1"), "'", "''") & "'")
                 If (rows.Length > 0) Then
                     Row = PrintTable.Rows.IndexOf(rows(0))
                     ' Attribute2 is compared as an exact string, so "M", "40", "30" and "80"
