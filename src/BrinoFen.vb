@@ -30,20 +30,16 @@ Public Class BrinoFen
     Public Function CreatePrint() As Object
         Dim Document As Xml.XmlDocument
         Dim str As New System.Text.StringBuilder
-        Dim QtyStr As System.Text.StringBuilder
         Dim StoreBrandName As String
         Dim strDetail As String
-        Dim shopAdd As String
-        Dim BillMessageStr, strHeader As String
+        Dim BillMessageStr As String
         Dim BillPrint As RISPrint4Mirevio
-        Dim strTitle As String
         Dim SMan As Store
         Dim strSman As New System.Text.StringBuilder
         Dim BillInfo As String
         Dim sw As IO.StringReader
         Dim ds As DataSet
         Dim objStore As Store
-        Dim i As Integer
         Dim NumericFormatString As String
 
         Dim drOrg As DataRow
@@ -55,8 +51,6 @@ Public Class BrinoFen
         Dim qty As Integer
         Dim amt As Double
         Dim attribute2 As String
-        Dim ProdCode As String
-        Dim drItem As DataRow
         Dim Row As Integer
         Dim obj As Object
         Dim nRows As Integer
