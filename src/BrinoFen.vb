@@ -393,8 +393,8 @@ Public Class BrinoFen
             Dim OptionParameterObj As New OptionParameter("ParameterKey='BillHeaderMessage1'", Con)
             If OptionParameterObj.IsStoreSpecific Then
                 Try
-                    Dim Option4Store As New Option4Store("OptionGroupID=2 AND ParameterID=" & CType(OptionParameterObj.ParameterID, String) & " AND StoreCode=" & CType(StoreCode, String), Con)
-                    MsgStr = CType(Option4Store.StoreSpecificValue, String)
+                    Dim Option4Store As New Option4Store("OptionGroupID=2 AND ParameterID=" & OptionParameterObj.ParameterID & " AND StoreCode=" & StoreCode, Con)
+                    MsgStr = Option4Store.StoreSpecificValue
                 Catch ex As Option4StoreNotFoundException
                     MsgStr = OptionParameterObj.ParameterValue
                 End Try
