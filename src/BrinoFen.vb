@@ -34,8 +34,8 @@ Public Class BrinoFen
         Dim strDetail As String
         Dim BillMessageStr As String
         Dim BillPrint As RISPrint4Mirevio
-        Dim SMan As Store
-        Dim strSman As New System.Text.StringBuilder
+        Dim CustomerStore As Store
+        Dim strCustomerStore As New System.Text.StringBuilder
         Dim BillInfo As String
         Dim sw As IO.StringReader
         Dim ds As DataSet
@@ -131,39 +131,39 @@ Public Class BrinoFen
                 If objStore.CSTNumber <> "" Then
                     str.Append("CST :" & objStore.CSTNumber)
                 End If
-                SMan = New Store("StoreCode=" & BillHeader.Attributes("CustomerCode").Value, Con)
-                If SMan.StoreName <> "" Then
-                    BillPrint.lblSalesmanAdd.Text = SMan.StoreName & ","
+                CustomerStore = New Store("StoreCode=" & BillHeader.Attributes("CustomerCode").Value, Con)
+                If CustomerStore.StoreName <> "" Then
+                    BillPrint.lblSalesmanAdd.Text = CustomerStore.StoreName & ","
                 End If
-                If SMan.Address1 <> "" Then
-                    strSman.Append(SMan.Address1 & "," & vbCrLf)
+                If CustomerStore.Address1 <> "" Then
+                    strCustomerStore.Append(CustomerStore.Address1 & "," & vbCrLf)
                 End If
-                If SMan.Address2 <> "" Then
-                    strSman.Append(SMan.Address2 & "," & vbCrLf)
+                If CustomerStore.Address2 <> "" Then
+                    strCustomerStore.Append(CustomerStore.Address2 & "," & vbCrLf)
                 End If
-                If SMan.Address3 <> "" Then
-                    If Not IsDBNull(SMan.Pincode) And Val(SMan.Pincode) <> 0 Then
-                        strSman.Append(SMan.Address3 & " - " & SMan.Pincode & "," & vbCrLf)
+                If CustomerStore.Address3 <> "" Then
+                    If Not IsDBNull(CustomerStore.Pincode) And Val(CustomerStore.Pincode) <> 0 Then
+                        strCustomerStore.Append(CustomerStore.Address3 & " - " & CustomerStore.Pincode & "," & vbCrLf)
                     Else
-                        strSman.Append(SMan.Address3 & "," & vbCrLf)
+                        strCustomerStore.Append(CustomerStore.Address3 & "," & vbCrLf)
                     End If
                 End If
                 ' StoreCity, Transport, LRNumber and Remarks are optional attributes.
                 ' GetNamedItem returns Nothing when one is absent, whereas
                 ' Attributes("x").Value would throw.
                 If Not IsNothing(BillHeader.Attributes.GetNamedItem("StoreCity")) Then
-                    strSman.Append(BillHeader.Attributes.GetNamedItem("StoreCity").Value & "." & vbCrLf & vbCrLf)
+                    strCustomerStore.Append(BillHeader.Attributes.GetNamedItem("StoreCity").Value & "." & vbCrLf & vbCrLf)
                 End If
-                If SMan.LandLine <> "" Then
-                    strSman.Append("Phone : " & SMan.LandLine & vbCrLf)
+                If CustomerStore.LandLine <> "" Then
+                    strCustomerStore.Append("Phone : " & CustomerStore.LandLine & vbCrLf)
                 End If
-                If SMan.TINNumber <> "" Then
-                    strSman.Append("TIN No : " & SMan.TINNumber & vbCrLf)
+                If CustomerStore.TINNumber <> "" Then
+                    strCustomerStore.Append("TIN No : " & CustomerStore.TINNumber & vbCrLf)
                 End If
-                If SMan.CSTNumber <> "" Then
-                    strSman.Append("CST :" & SMan.CSTNumber)
+                If CustomerStore.CSTNumber <> "" Then
+                    strCustomerStore.Append("CST :" & CustomerStore.CSTNumber)
                 End If
-                BillPrint.lblSManCity.Text = strSman.ToString
+                BillPrint.lblSManCity.Text = strCustomerStore.ToString
                 BillPrint.lblStoreAddress.Text = str.ToString
             End If
 
@@ -171,9 +171,9 @@ Public Class BrinoFen
             ' instead, and the address is centred.
             If BillHeader.Attributes("TransId").Value = 56 Then 'For Internal Sales Return
                 BillPrint.lblDeliveryType.Text = "INVOICE RETURN"
-                SMan = New Store("StoreCode=" & BillHeader.Attributes("CustomerCode").Value, Con)
-                If SMan.StoreName <> "" Then
-                    BillPrint.lblStoreName.Text = SMan.StoreName & ","
+                CustomerStore = New Store("StoreCode=" & BillHeader.Attributes("CustomerCode").Value, Con)
+                If CustomerStore.StoreName <> "" Then
+                    BillPrint.lblStoreName.Text = CustomerStore.StoreName & ","
                 End If
                 If objStore.Address1 <> "" Then
                     str.Append(objStore.Address1 & "," & vbCrLf)
@@ -198,37 +198,37 @@ Public Class BrinoFen
                     str.Append("CST :" & objStore.CSTNumber)
                 End If
 
-                If SMan.Address1 <> "" Then
-                    strSman.Append(SMan.Address1 & ",")
+                If CustomerStore.Address1 <> "" Then
+                    strCustomerStore.Append(CustomerStore.Address1 & ",")
                 End If
-                If SMan.Address2 <> "" Then
-                    strSman.Append(SMan.Address2 & ",")
+                If CustomerStore.Address2 <> "" Then
+                    strCustomerStore.Append(CustomerStore.Address2 & ",")
                 End If
-                If SMan.Address3 <> "" Then
-                    If Not IsDBNull(SMan.Pincode) And Val(SMan.Pincode) <> 0 Then
-                        strSman.Append(SMan.Address3 & " - " & SMan.Pincode & "," & vbCrLf)
+                If CustomerStore.Address3 <> "" Then
+                    If Not IsDBNull(CustomerStore.Pincode) And Val(CustomerStore.Pincode) <> 0 Then
+                        strCustomerStore.Append(CustomerStore.Address3 & " - " & CustomerStore.Pincode & "," & vbCrLf)
                     Else
-                        strSman.Append(SMan.Address3 & "," & vbCrLf)
+                        strCustomerStore.Append(CustomerStore.Address3 & "," & vbCrLf)
                     End If
                 End If
 
                 If Not IsNothing(BillHeader.Attributes.GetNamedItem("StoreCity")) Then
-                    strSman.Append(BillHeader.Attributes.GetNamedItem("StoreCity").Value & ".")
-                    strSman.Append(vbCrLf)
+                    strCustomerStore.Append(BillHeader.Attributes.GetNamedItem("StoreCity").Value & ".")
+                    strCustomerStore.Append(vbCrLf)
                 End If
-                If SMan.LandLine <> "" Then
-                    strSman.Append("Phone : " & SMan.LandLine & vbCrLf)
+                If CustomerStore.LandLine <> "" Then
+                    strCustomerStore.Append("Phone : " & CustomerStore.LandLine & vbCrLf)
                 End If
-                If SMan.TINNumber <> "" Then
-                    strSman.Append("TIN No : " & SMan.TINNumber & vbCrLf)
+                If CustomerStore.TINNumber <> "" Then
+                    strCustomerStore.Append("TIN No : " & CustomerStore.TINNumber & vbCrLf)
                 End If
-                If SMan.CSTNumber <> "" Then
-                    strSman.Append("CST :" & SMan.CSTNumber)
+                If CustomerStore.CSTNumber <> "" Then
+                    strCustomerStore.Append("CST :" & CustomerStore.CSTNumber)
                 End If
                 BillPrint.lblSalesmanAdd.Text = StoreBrandName
                 BillPrint.cellHeader.Size = New Size(533, 1)
                 BillPrint.lblStoreAddress.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-                BillPrint.lblStoreAddress.Text = strSman.ToString
+                BillPrint.lblStoreAddress.Text = strCustomerStore.ToString
                 BillPrint.lblSManCity.Text = str.ToString
             End If
 
