@@ -37,7 +37,7 @@ Public Class BrinoFen
         Dim CustomerStore As Store
         Dim strCustomerStore As New System.Text.StringBuilder
         Dim BillInfo As String
-        Dim sw As IO.StringReader
+        Dim sr As IO.StringReader
         Dim ds As DataSet
         Dim objStore As Store
         Dim NumericFormatString As String
@@ -71,9 +71,9 @@ Public Class BrinoFen
             BillInfo = Web.Util4ISPrint.ISBillHelper.GetInternalSalesHeader4Print(Con, ht)
             strDetail = Web.Util4ISPrint.ISBillHelper.GetInternalSalesDetail4Print(Con, ht)
 
-            sw = New IO.StringReader(strDetail)
+            sr = New IO.StringReader(strDetail)
             ds = New DataSet
-            ds.ReadXml(sw)
+            ds.ReadXml(sr)
             ' The first table of the detail XML holds the line items read below: ProductCode,
             ' ProductName, Attribute1 (style), Attribute2 (size), Quantity and Amount.
             ds.Tables(0).TableName = "Products"
